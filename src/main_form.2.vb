@@ -22,7 +22,7 @@ Partial Public Class main_form
         warstwa_0.Text = ustawienia(14)
         kolor_warstwy_0.Text = ustawienia(15)
         rodzaj_linii_warstwy_0.Text = ustawienia(16)
-        szer_linii_warstwy_0.Text = ustawienia(17)
+        szer_linii_warstwy_0.Value = Replace(ustawienia(17), ".", ",")
         warstwa_1.Text = ustawienia(19)
         kolor_warstwy_1.Text = ustawienia(20)
         rodzaj_linii_warstwy_1.Text = ustawienia(21)
@@ -211,10 +211,10 @@ Partial Public Class main_form
 
         ' GetValue returns Nothing when the key or value is missing, and Nothing = "" is True in
         ' VB. Both cases therefore show the prompt text and leave elronix_path unchanged.
-        If My.Computer.Registry.GetValue("hkey_local_machine\software\elronix", "path", Nothing) = "" Then
+        If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\software\elronix", "path", Nothing) = "" Then
             elronix_path_textbox.Text = "Podaj ścieżkę do plików ElroNixa"
         Else
-            elronix_path_textbox.Text = My.Computer.Registry.GetValue("hkey_local_machine\software\elronix", "path", Nothing)
+            elronix_path_textbox.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\software\elronix", "path", Nothing)
             elronix_path = elronix_path_textbox.Text
         End If
         ' The settings file is read as code page 1250, so Polish layer and block names come

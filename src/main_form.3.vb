@@ -96,14 +96,15 @@ Partial Public Class main_form
     End Sub
 
     Private Sub Przeglądaj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Przeglądaj.Click
-        FolderBrowserDialog1.ShowDialog()
-        elronix_path_textbox.Text = FolderBrowserDialog1.SelectedPath
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            elronix_path_textbox.Text = FolderBrowserDialog1.SelectedPath
+        End If
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ustaw_button.Click
         ' Trailing backslashes are removed because paths are later built by appending
         ' "\support\...".
-        My.Computer.Registry.SetValue("hkey_local_machine\software\elronix", "path", elronix_path_textbox.Text.Trim("\"))
+        My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\software\elronix", "path", elronix_path_textbox.Text.Trim("\"))
         MessageBox.Show("Dopisano poprawnie ścieżkę do rejestru", "ElroNix", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
