@@ -104,7 +104,7 @@ Partial Public Class main_form
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ustaw_button.Click
         ' Trailing backslashes are removed because paths are later built by appending
         ' "\support\...".
-        My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\software\elronix", "path", elronix_path_textbox.Text.Trim("\"))
+        My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\software\elronix", "path", elronix_path_textbox.Text.TrimEnd("\"))
         MessageBox.Show("Dopisano poprawnie ścieżkę do rejestru", "ElroNix", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 

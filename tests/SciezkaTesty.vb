@@ -2,7 +2,7 @@ Public Class SciezkaTesty
     Private Const Zacheta As String = "Podaj ścieżkę do plików ElroNixa"
 
     <Fact>
-    Public Sub Ustaw_wpisuje_sciezke_bez_ukosnikow_a_nowe_okno_czyta_z_niej()
+    Public Sub Ustaw_wpisuje_sciezke_bez_ukosnikow_na_koncu_a_nowe_okno_czyta_z_niej()
         Przygotuj()
         Dim nowy = Przygotuj(rejestruj:=False)
         Dim ustawienia = Path.Combine(nowy, "support", "settings.dat")
@@ -20,7 +20,12 @@ Public Class SciezkaTesty
         form = Pokaz(New Calvolia.main_form())
         Assert.Equal(nowy, Kontrolka(Of TextBox)(form, "elronix_path_textbox").Text)
         Assert.Equal("Ogrodzenia", Kontrolka(Of TextBox)(form, "warstwa_0").Text)
+
+        Kontrolka(Of TextBox)(form, "elronix_path_textbox").Text = "\\serwer\elronix\"
+        ZamykajacDialogi(Sub() Kontrolka(Of Button)(form, "ustaw_button").PerformClick())
         form.Close()
+
+        Assert.Equal("\\serwer\elronix", Microsoft.Win32.Registry.GetValue(Klucz, "path", Nothing))
     End Sub
 
     <Fact>
