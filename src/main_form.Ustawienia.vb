@@ -115,7 +115,7 @@ Partial Public Class main_form
     ''' not matter because each one targets a fixed index.
     ''' </summary>
     Public Function zapis_tablicy_z_textboxow()
-        ' Slot 11 is filled from the path textbox. Form1_Load sets that textbox from the registry,
+        ' Slot 11 is filled from the path textbox. main_form_Load sets that textbox from the registry,
         ' not from this slot.
         ustawienia(11) = elronix_path_textbox.Text
         ustawienia(14) = warstwa_0.Text
@@ -207,7 +207,7 @@ Partial Public Class main_form
 
     End Function
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub main_form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' GetValue returns Nothing when the key or value is missing, and Nothing = "" is True in
         ' VB. Both cases therefore show the prompt text and leave elronix_path unchanged.

@@ -101,7 +101,7 @@ Partial Public Class main_form
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ustaw_button.Click
+    Private Sub ustaw_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ustaw_button.Click
         ' Trailing backslashes are removed because paths are later built by appending
         ' "\support\...".
         My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\software\elronix", "path", elronix_path_textbox.Text.TrimEnd("\"))
