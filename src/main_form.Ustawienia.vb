@@ -15,7 +15,7 @@ Partial Public Class main_form
     ''' Copies fixed slots of ustawienia into the controls. The list must hold at least 171 lines,
     ''' or reading index 170 throws.
     ''' </summary>
-    Public Function ustawianie_textboxow_z_tablicy()
+    Public Sub ustawianie_textboxow_z_tablicy()
         ' Each numbered layer uses five slots starting at 14 + 5n: name, colour, linetype and
         ' width. For example, layer 3 uses 29, 30, 31 and 32. The fifth slot is never read or
         ' written here.
@@ -108,13 +108,13 @@ Partial Public Class main_form
         autostart_7.CheckState = CInt(ustawienia(168))
         domyslny_styl_tekstu.Text = ustawienia(170)
 
-    End Function
+    End Sub
     ''' <summary>
     ''' Writes the controls back into the same slots that ustawianie_textboxow_z_tablicy reads.
     ''' Slots not assigned here keep the text read from the file. The order of the assignments does
     ''' not matter because each one targets a fixed index.
     ''' </summary>
-    Public Function zapis_tablicy_z_textboxow()
+    Public Sub zapis_tablicy_z_textboxow()
         ' Slot 11 is filled from the path textbox. main_form_Load sets that textbox from the registry,
         ' not from this slot.
         ustawienia(11) = elronix_path_textbox.Text
@@ -205,7 +205,7 @@ Partial Public Class main_form
         ustawienia(168) = CStr(autostart_7.CheckState)
         ustawienia(170) = CStr(domyslny_styl_tekstu.Text)
 
-    End Function
+    End Sub
 
     Private Sub main_form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
