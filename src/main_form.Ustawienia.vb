@@ -192,10 +192,10 @@ Partial Public Class main_form
         ustawienia(142) = CStr(autostart_0.CheckState)
         ustawienia(144) = warstwa_z_rzutniami.Text
         ustawienia(146) = CStr(Warstwa_z_rzutniami_niedrukowalna.CheckState)
-        ustawienia(148) = CStr(kolor_warstwy_z_rzutniami.Text)
-        ustawienia(150) = CStr(nazwa_bloku_do_spadku_w_lewo.Text)
-        ustawienia(152) = CStr(nazwa_bloku_do_spadku_w_prawo.Text)
-        ustawienia(154) = CStr(nazwa_bloku_kota.Text)
+        ustawienia(148) = kolor_warstwy_z_rzutniami.Text
+        ustawienia(150) = nazwa_bloku_do_spadku_w_lewo.Text
+        ustawienia(152) = nazwa_bloku_do_spadku_w_prawo.Text
+        ustawienia(154) = nazwa_bloku_kota.Text
         ustawienia(156) = CStr(autostart_1.CheckState)
         ustawienia(158) = CStr(autostart_2.CheckState)
         ustawienia(160) = CStr(autostart_3.CheckState)
@@ -203,7 +203,7 @@ Partial Public Class main_form
         ustawienia(164) = CStr(autostart_5.CheckState)
         ustawienia(166) = CStr(autostart_6.CheckState)
         ustawienia(168) = CStr(autostart_7.CheckState)
-        ustawienia(170) = CStr(domyslny_styl_tekstu.Text)
+        ustawienia(170) = domyslny_styl_tekstu.Text
 
     End Sub
 
@@ -224,7 +224,6 @@ Partial Public Class main_form
         ustawienia = Split(file, vbCrLf)  ' Rozdzielenie ciągu.
         elronix_url = "www.cadtools.example"
         LinkLabel1.Text = elronix_url & vbCrLf & "<kontakt@cadtools.example>"
-        ustawienia = Split(file, vbCrLf)  ' Rozdzielenie ciągu.
         ' This runs only after ustawienia has been split, because it indexes that list directly.
         ustawianie_textboxow_z_tablicy()
 

@@ -1,5 +1,3 @@
-Imports System.IO.Ports
-Imports System.Text
 Partial Public Class main_form
     Inherits System.Windows.Forms.Form
 
